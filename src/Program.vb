@@ -103,6 +103,11 @@ Public Class claRectangle
         gfx.Clear(System.Drawing.SystemColors.Control)
         gfx.FillRectangle(GroupBrush, 1.0F, 1.0F, gdecWidth, gdecHeight)
 
+        ' Release the drawing objects, so GDI handles do not pile up on every redraw.
+        gfx.Dispose()
+        GroupPen.Dispose()
+        GroupBrush.Dispose()
+
     End Function
 
 End Class
